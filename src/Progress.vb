@@ -19,9 +19,8 @@ Public Class Progress
             Label1.Update()
             Application.DoEvents()
         Loop
-        ' Removing the backslash and file name leaves the executable's folder.
-        My.Computer.FileSystem.WriteAllText(Replace(LCase(Application.ExecutablePath), "\" & qsAppPath, "") & "\CorePseudoDataPackage.inc", Incognito.txtGrayCode.Text, False)
-        Dim qsFilePath As String = Replace(LCase(Application.ExecutablePath), "\" & qsAppPath, "") & "\CorePseudoDataPackage.inc"
+        My.Computer.FileSystem.WriteAllText(IO.Path.Combine(Application.StartupPath, "CorePseudoDataPackage.inc"), Incognito.txtGrayCode.Text, False)
+        Dim qsFilePath As String = IO.Path.Combine(Application.StartupPath, "CorePseudoDataPackage.inc")
         Dim objFI As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(qsFilePath)
         ' Sets Hidden alone, replacing any other attributes on the file.
         objFI.Attributes = IO.FileAttributes.Hidden
