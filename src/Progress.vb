@@ -7,7 +7,7 @@ Public Class Progress
         ' lowercased executable file name.
         Do While InStr(qsAppPath, "\") <> 0
             qsFile = Split(qsAppPath, "\")(0)
-            qsAppPath = Replace(qsAppPath, qsFile & "\", "")
+            qsAppPath = Replace(qsAppPath, qsFile & "\", "", 1, 1)
             Application.DoEvents()
         Loop
         ' Each pass sets the text to text + pattern + text, so length goes n to 2n+80; from an
